@@ -48,9 +48,11 @@ Partial Public Class Form1
             Label125.Text = "Unknown IP"
         End Try
 
-        'Set program data file path based on whether this is a 64 or 32 bit system
+        'Set program data file path based on whether this is a 64 or 32 bit system, or a Unix one
         If IO.Directory.Exists("C:\Program Files (x86)\") = True Then
             ProgramLibaryPath = "C:\Program Files (x86)\REMO Console\Programs Library\"
+        ElseIf IO.Path.DirectorySeparatorChar = "/" Then
+            ProgramLibaryPath = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "/Remote_Outlet/Programs Library/"
         Else
             ProgramLibaryPath = "C:\Program Files\REMO Console\Programs Library\"
         End If

@@ -253,6 +253,40 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Runs the editor's script from its first line, or on from where Pause left it; MainTick calls
+    ''' RunProgram while PrgmEditorStat is True.
+    ''' </summary>
+    Private Sub btn_Run_Click(sender As System.Object, e As System.EventArgs) Handles btn_Run.Click
+        If CheckBox29.Checked = True Then
+            Music.SoundLocation = txt_MusicPath.Text
+            MusicGo()
+        End If
+        If WaitingforTimeUP = True Then PrgmEditorTimer.Enabled = True
+        PrgmEditorStat = TriState.True
+    End Sub
+
+    Private Sub Button59_Click(sender As System.Object, e As System.EventArgs) Handles Button59.Click
+        If CheckBox29.Checked = True Then
+            MsgBox("Pausing is not allowed while the music is started with the program")
+        Else
+            PrgmEditorStat = TriState.False
+            PrgmEditorTimer.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Ends the run and any wait; the next Run starts at line one.
+    ''' </summary>
+    Private Sub Button41_Click(sender As System.Object, e As System.EventArgs) Handles Button41.Click
+        PrgmEditorStat = TriState.False
+        PrgmEditorTimer.Enabled = False
+        WaitingforTimeUP = False
+        TimeUP = False
+        CurrentLine = 0
+        If CheckBox29.Checked = True Then Music.Stop()
+    End Sub
+
 #End Region
 
 #Region "Program Save Button"
@@ -366,17 +400,12 @@ Partial Public Class Form1
                 ' GetFileSystemEntries returns a new array, and Split below does too, so the
                 ' declared sizes do not limit anything.
                 Filenames = Directory.GetFileSystemEntries(ProgramLibaryPath)
-                Dim Fullname(999) As String
                 Dim Simplename(9) As String
                 Dim count As Integer = 0
                 While count < Filenames.Length
-                    ' Takes the fifth backslash-separated segment as the file name. For example,
-                    ' "C:\A\B\C\name .txt" gives "name .txt". This ties the listing to a library
-                    ' path of that depth.
-                    Fullname = Split(Filenames(count), "\")
-                    ' Keeps the text before the first dot. A name that itself contains a dot is
-                    ' listed shortened and will not load.
-                    Simplename = Split(Fullname(4), ".")
+                    ' Keeps the text before the first dot of the file name. A name that itself
+                    ' contains a dot is listed shortened and will not load.
+                    Simplename = Split(Path.GetFileName(Filenames(count)), ".")
                     ListBox4.Items.Insert(count, Simplename(0))
                     count = count + 1
 
@@ -445,7 +474,7 @@ Partial Public Class Form1
 
     Private Sub Button47_Click(sender As System.Object, e As System.EventArgs) Handles Button47.Click
         Timer2Enabled = False
-        RadioButton3.Checked = True
+        RadioButton5.Checked = True
         Timer2ONTime = "0000"
         Timer2OFFTime = "0000"
         MaskedTextBox4.Text = Timer2ONTime
@@ -458,129 +487,129 @@ Partial Public Class Form1
 
     Private Sub Button48_Click(sender As System.Object, e As System.EventArgs) Handles Button48.Click
         Timer3Enabled = False
-        RadioButton3.Checked = True
+        RadioButton7.Checked = True
         Timer3ONTime = "0000"
         Timer3OFFTime = "0000"
         MaskedTextBox8.Text = Timer3ONTime
         MaskedTextBox7.Text = Timer3OFFTime
         Panel28.BackColor = Color.Gray
-        TextBox2.Text = "Nickname"
+        TextBox4.Text = "Nickname"
 
 
     End Sub
 
     Private Sub Button49_Click(sender As System.Object, e As System.EventArgs) Handles Button49.Click
         Timer4Enabled = False
-        RadioButton3.Checked = True
+        RadioButton9.Checked = True
         Timer4ONTime = "0000"
         Timer4OFFTime = "0000"
         MaskedTextBox10.Text = Timer4ONTime
         MaskedTextBox9.Text = Timer4OFFTime
         Panel29.BackColor = Color.Gray
-        TextBox2.Text = "Nickname"
+        TextBox17.Text = "Nickname"
 
 
     End Sub
 
     Private Sub Button53_Click(sender As System.Object, e As System.EventArgs) Handles Button53.Click
         Timer5Enabled = False
-        RadioButton3.Checked = True
+        RadioButton17.Checked = True
         Timer5ONTime = "0000"
         Timer5OFFTime = "0000"
         MaskedTextBox18.Text = Timer5ONTime
         MaskedTextBox17.Text = Timer5OFFTime
         Panel33.BackColor = Color.Gray
-        TextBox2.Text = "Nickname"
+        TextBox21.Text = "Nickname"
 
 
     End Sub
 
     Private Sub Button52_Click(sender As System.Object, e As System.EventArgs) Handles Button52.Click
         Timer6Enabled = False
-        RadioButton3.Checked = True
+        RadioButton15.Checked = True
         Timer6ONTime = "0000"
         Timer6OFFTime = "0000"
         MaskedTextBox16.Text = Timer6ONTime
         MaskedTextBox15.Text = Timer6OFFTime
         Panel32.BackColor = Color.Gray
-        TextBox2.Text = "Nickname"
+        TextBox20.Text = "Nickname"
 
 
     End Sub
 
     Private Sub Button51_Click(sender As System.Object, e As System.EventArgs) Handles Button51.Click
         Timer7Enabled = False
-        RadioButton3.Checked = True
+        RadioButton13.Checked = True
         Timer7ONTime = "0000"
         Timer7OFFTime = "0000"
         MaskedTextBox14.Text = Timer7ONTime
         MaskedTextBox13.Text = Timer7OFFTime
         Panel31.BackColor = Color.Gray
-        TextBox2.Text = "Nickname"
+        TextBox19.Text = "Nickname"
 
 
     End Sub
 
     Private Sub Button50_Click(sender As System.Object, e As System.EventArgs) Handles Button50.Click
         Timer8Enabled = False
-        RadioButton3.Checked = True
+        RadioButton11.Checked = True
         Timer8ONTime = "0000"
         Timer8OFFTime = "0000"
         MaskedTextBox12.Text = Timer8ONTime
         MaskedTextBox11.Text = Timer8OFFTime
         Panel30.BackColor = Color.Gray
-        TextBox2.Text = "Nickname"
+        TextBox18.Text = "Nickname"
 
 
     End Sub
 
     Private Sub Button55_Click(sender As System.Object, e As System.EventArgs) Handles Button55.Click
         Timer9Enabled = False
-        RadioButton3.Checked = True
+        RadioButton25.Checked = True
         Timer9ONTime = "0000"
         Timer9OFFTime = "0000"
         MaskedTextBox26.Text = Timer9ONTime
         MaskedTextBox25.Text = Timer9OFFTime
         Panel37.BackColor = Color.Gray
-        TextBox2.Text = "Nickname"
+        TextBox25.Text = "Nickname"
 
 
     End Sub
 
     Private Sub Button56_Click(sender As System.Object, e As System.EventArgs) Handles Button56.Click
         Timer10Enabled = False
-        RadioButton3.Checked = True
+        RadioButton23.Checked = True
         Timer10ONTime = "0000"
         Timer10OFFTime = "0000"
         MaskedTextBox24.Text = Timer10ONTime
         MaskedTextBox23.Text = Timer10OFFTime
         Panel36.BackColor = Color.Gray
-        TextBox2.Text = "Nickname"
+        TextBox24.Text = "Nickname"
 
     End Sub
 
     Private Sub Button57_Click(sender As System.Object, e As System.EventArgs) Handles Button57.Click
         Timer11Enabled = False
-        RadioButton3.Checked = True
+        RadioButton21.Checked = True
         Timer11ONTime = "0000"
         Timer11OFFTime = "0000"
         MaskedTextBox22.Text = Timer11ONTime
         MaskedTextBox21.Text = Timer11OFFTime
-        Panel3.BackColor = Color.Gray
-        TextBox35.Text = "Nickname"
+        Panel35.BackColor = Color.Gray
+        TextBox23.Text = "Nickname"
 
 
     End Sub
 
     Private Sub Button58_Click(sender As System.Object, e As System.EventArgs) Handles Button58.Click
         Timer12Enabled = False
-        RadioButton3.Checked = True
+        RadioButton19.Checked = True
         Timer12ONTime = "0000"
         Timer12OFFTime = "0000"
         MaskedTextBox20.Text = Timer12ONTime
         MaskedTextBox19.Text = Timer12OFFTime
         Panel34.BackColor = Color.Gray
-        TextBox2.Text = "Nickname"
+        TextBox22.Text = "Nickname"
 
 
     End Sub

@@ -16,7 +16,7 @@ Partial Public Class Form1
             programtodelete = Trim(TextBox26.Text)
             ' Saved programs are named with a space before ".txt". ProgramLibaryPath must end with
             ' a path separator for this to form a valid path.
-            programtodelete = ProgramLibaryPath & TextBox26.Text & " .txt"
+            programtodelete = ProgramLibaryPath & programtodelete & " .txt"
             programtodelete.Trim()
             File.Delete(programtodelete)
         End If
@@ -77,6 +77,10 @@ Partial Public Class Form1
                 "Product of Dallevel Solutions 2011")
     End Sub
 
+
+    Private Sub CheckForUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdateToolStripMenuItem.Click
+        MsgBox(Label109.Text & Label110.Text)
+    End Sub
 
     Private Sub Button69_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
         MsgBox("If program looping is enabled, make sure the song is not longer than your program." & vbNewLine & _

@@ -37,7 +37,8 @@ Friend Module UI
                              Done.Set()
                          End Try
                      End Sub)
-            Done.Wait()
+            ' A modal message box that nobody closes would stop the run: the test fails instead.
+            Assert.True(Done.Wait(60000), "The test did not finish within a minute")
         End Using
         If Failure IsNot Nothing Then Failure.Throw()
     End Sub
@@ -46,6 +47,7 @@ Friend Module UI
     ''' Lets the program work until the condition holds, for at most ms milliseconds.
     ''' </summary>
     Function WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
+        If Thread.CurrentThread IsNot Worker Then Return SpinWait.SpinUntil(Condition, ms)
         Dim Watch As Stopwatch = Stopwatch.StartNew()
         Do Until Condition()
             If Watch.ElapsedMilliseconds > ms Then Return False
@@ -55,8 +57,11 @@ Friend Module UI
         Return True
     End Function
 
-    Sub Pump(ByVal ms As Integer)
-        WaitFor(Function() False, ms)
+    ''' <summary>
+    ''' Clicks a control the way the mouse does (a text box has no PerformClick).
+    ''' </summary>
+    Sub Click(ByVal Target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
     End Sub
 
     ''' <summary>

@@ -16,9 +16,13 @@ Public Class SetupTests
                        Assert.True(UI.WaitFor(Function() Program.StatusLabel.Text = "Connected"))
                        Assert.True(Device.WaitFor("g: auto status"))
                        Assert.True(Device.WaitFor("!: all receivers OFF"))
-                       Program.Close()
-                       Assert.True(Device.WaitFor("!: all receivers OFF", 2))
                        Program.Button5.PerformClick()
+                       Assert.True(UI.WaitFor(Function() Program.StatusLabel.Text = "Disconnected"))
+                       Program.Button4.PerformClick()
+                       Assert.Equal("REMO1", Program.TextBox1.Text)
+                       Program.ExitToolStripMenuItem.PerformClick()
+                       Assert.True(Device.WaitFor("!: all receivers OFF", 3))
+                       Assert.True(UI.WaitFor(Function() Program.IsDisposed))
                    End Sub)
         End Using
     End Sub

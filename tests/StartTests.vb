@@ -14,6 +14,12 @@ Public Class StartTests
                    Assert.True(UI.WaitFor(Function() Program.Label101.Visible))
                    Assert.True(Program.Enabled)
                    Assert.Equal("Disconnected", Program.StatusLabel.Text)
+                   Program.ToolStripMenuItem2.PerformClick()
+                   Assert.False(Program.Visible)
+                   Program.ToolStripMenuItem1.PerformClick()
+                   Assert.True(Program.Visible)
+                   Program.ToolStripMenuItem3.PerformClick()
+                   Assert.True(UI.WaitFor(Function() Program.IsDisposed))
                End Sub)
     End Sub
 

@@ -1,6 +1,7 @@
 ' Stand-in for the Remote_Outlet serial controller (a device, not rebuilt here): a console program
 ' that holds the device end of a pty pair made by socat and answers the program's commands the
-' way the controller does. It prints each command it gets and the 12 receivers' state.
+' way the controller does. It prints each command it gets, with the time, and the 12 receivers'
+' state.
 '
 ' Usage: mono Controller.exe [device path, default /tmp/remo-device] [model, default REMO1]
 ' A model holding REMO2A is the two-receiver device; a model without REMO is not recognised.
@@ -32,21 +33,21 @@ Module Controller
                     Case "v"c
                         Answer(Output, "v", "1.0")
                     Case "g"c
-                        Console.WriteLine("g: auto status and module LED ON")
+                        Say("g: auto status and module LED ON")
                     Case "d"c
-                        Console.WriteLine("d: module LED OFF")
+                        Say("d: module LED OFF")
                     Case "!"c
                         SetAll(False)
-                        Console.WriteLine("!: all receivers OFF")
+                        Say("!: all receivers OFF")
                         PrintReceivers()
                     Case "@"c
                         SetAll(True)
-                        Console.WriteLine("@: all receivers ON")
+                        Say("@: all receivers ON")
                         PrintReceivers()
                     Case "R"c
                         Switch(Device)
                     Case Else
-                        Console.WriteLine("unknown command " & Command)
+                        Say("unknown command " & Command)
                 End Select
             Loop
         End Using
@@ -56,7 +57,7 @@ Module Controller
         Dim Bytes() As Byte = Text.Encoding.ASCII.GetBytes(Reply & "*")
         Device.Write(Bytes, 0, Bytes.Length)
         Device.Flush()
-        Console.WriteLine(Command & ": answered " & Reply & "*")
+        Say(Command & ": answered " & Reply & "*")
     End Sub
 
     Private Sub Switch(ByVal Device As FileStream)
@@ -69,12 +70,19 @@ Module Controller
         Dim Chan As Integer = Val(Args(0))
         Dim RX As Integer = Val(Args(1))
         If Chan < 1 Or Chan > 4 Or RX < 1 Or RX > 3 Or (Args(2) <> "1" And Args(2) <> "0") Then
-            Console.WriteLine("R" & Args & ": bad receiver command")
+            Say("R" & Args & ": bad receiver command")
             Exit Sub
         End If
         Receivers((Chan - 1) * 3 + RX - 1) = Args(2) = "1"
-        Console.WriteLine("R" & Args & ": Ch" & Chan & " R" & RX & If(Args(2) = "1", " ON", " OFF"))
+        Say("R" & Args & ": Ch" & Chan & " R" & RX & If(Args(2) = "1", " ON", " OFF"))
         PrintReceivers()
+    End Sub
+
+    ''' <summary>
+    ''' Prints what a command did, after the time it came.
+    ''' </summary>
+    Private Sub Say(ByVal Text As String)
+        Console.WriteLine(Format(Now, "HH:mm:ss.fff") & "  " & Text)
     End Sub
 
     Private Sub SetAll(ByVal TurnOn As Boolean)

@@ -64,14 +64,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Opens the port named in CurrentPortTextbox with the designer's settings. A port that cannot
-    ''' be opened is reported.
+    ''' Opens the port named in CurrentPortTextbox with the designer's settings; RxBuff starts empty,
+    ''' so InitController waits for this controller's reply. A port that cannot be opened is reported.
     ''' </summary>
     Private Sub SerialPortConnect()
         Try
             SerialPort1.PortName = CurrentPortTextbox.Text
             SerialPort1.Open()
-            RxBuff = Nothing
+            RxBuff = ""
         Catch ex As Exception
             MsgBox("Could not open port " & CurrentPortTextbox.Text & vbCrLf & ex.Message)
         End Try

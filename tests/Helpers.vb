@@ -12,7 +12,8 @@ Friend Class Started
     Private ReadOnly Output As New Text.StringBuilder
 
     ''' <summary>
-    ''' socat's pty pair (/dev/ttyUSB0 for the program) and the controller stand-in on it.
+    ''' socat's pty pair (/dev/ttyUSB0 for the program) and, unless Model is Nothing, the controller
+    ''' stand-in on it.
     ''' </summary>
     Shared Function Controller(Optional ByVal Model As String = "REMO1") As Started
         Dim Device As New Started()
@@ -20,6 +21,7 @@ Friend Class Started
             File.Delete("/tmp/remo-device")
             Device.Start("socat", "pty,raw,echo=0,link=/dev/ttyUSB0 pty,raw,echo=0,link=/tmp/remo-device")
             Assert.True(SpinWait.SpinUntil(Function() File.Exists("/tmp/remo-device"), 5000), Device.Printed)
+            If Model Is Nothing Then Return Device
             Device.Start("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(Started).Assembly.Location), "Controller.exe") & """ /tmp/remo-device " & Model)
             Assert.True(Device.WaitFor("Controller stand-in", 1, 15000), Device.Printed)
             Return Device

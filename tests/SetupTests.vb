@@ -47,9 +47,11 @@ Public Class SetupTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub AReplyWithoutRemoBringsDialog1()
-        Using Device As Started = Started.Controller("XYZ100")
+    <Theory>
+    <InlineData("XYZ100")>
+    <InlineData(Nothing)>
+    Public Sub AReplyWithoutRemoOrNoReplyBringsDialog1(ByVal Model As String)
+        Using Device As Started = Started.Controller(Model)
             UI.Run(Sub()
                        Dim Program As Form1 = UI.StartProgram("/dev/ttyUSB0")
                        Assert.True(My.MyProject.Forms.Dialog1.Visible)

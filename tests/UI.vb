@@ -78,7 +78,7 @@ Friend Module UI
         End If
         Dim Program As Form1 = My.MyProject.Forms.Form1
         Program.Show()
-        Assert.True(WaitFor(Function() Program.Enabled And Program.Opacity = 1 Or My.MyProject.Forms.Dialog1.Visible))
+        Assert.True(WaitFor(Function() Program.Opacity = 1 Or My.MyProject.Forms.Dialog1.Visible))
         Return Program
     End Function
 

@@ -2,16 +2,23 @@ Imports System.IO
 
 Public Class ProgramTests
 
+    ''' <summary>
+    ''' Chooses Ch1 R2 on the Setup tab, then runs the script in the program editor.
+    ''' </summary>
+    Private Sub RunScript(ByVal Program As Form1, ByVal Script As String)
+        Program.CheckBox1.Checked = True
+        Program.CheckBox7.Checked = True
+        Program.TabControl1.SelectedTab = Program.TabPage4
+        Program.ProgramEditorRTB.Text = Script
+        Program.btn_Run.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub AScriptSwitchesItsReceiverOnAndOff()
         Using Device As Started = Started.Controller()
             UI.Run(Sub()
                        Dim Program As Form1 = UI.StartProgram("/dev/ttyUSB0")
-                       Program.CheckBox1.Checked = True
-                       Program.CheckBox7.Checked = True
-                       Program.TabControl1.SelectedTab = Program.TabPage4
-                       Program.ProgramEditorRTB.Text = "R,1,2,1" & vbLf & "B,1" & vbLf & "r,1,2,0"
-                       Program.btn_Run.PerformClick()
+                       RunScript(Program, "R,1,2,1" & vbLf & "B,1" & vbLf & "r,1,2,0")
                        Assert.True(Device.WaitFor("R121: Ch1 R2 ON"))
                        Assert.True(Device.WaitFor("R120: Ch1 R2 OFF"))
                        Assert.Equal("3", Program.linesLabel.Text)
@@ -25,11 +32,7 @@ Public Class ProgramTests
     Public Sub PauseKeepsThePlaceAndStopEndsTheRun()
         UI.Run(Sub()
                    Dim Program As Form1 = UI.StartDemo()
-                   Program.CheckBox1.Checked = True
-                   Program.CheckBox7.Checked = True
-                   Program.TabControl1.SelectedTab = Program.TabPage4
-                   Program.ProgramEditorRTB.Text = "R,1,2,1" & vbLf & "S,1" & vbLf & "R,1,2,0" & vbLf & "S,60"
-                   Program.btn_Run.PerformClick()
+                   RunScript(Program, "R,1,2,1" & vbLf & "S,1" & vbLf & "R,1,2,0" & vbLf & "S,60")
                    Assert.True(UI.WaitFor(Function() Program.TextBox7.Text = "ON"))
                    Program.Button59.PerformClick()
                    UI.WaitFor(Function() False, 1500)
@@ -46,11 +49,7 @@ Public Class ProgramTests
     Public Sub ABadLineStopsTheRunWithItsError()
         UI.Run(Sub()
                    Dim Program As Form1 = UI.StartDemo()
-                   Program.CheckBox1.Checked = True
-                   Program.CheckBox7.Checked = True
-                   Program.TabControl1.SelectedTab = Program.TabPage4
-                   Program.ProgramEditorRTB.Text = "R,1,2,5" & vbLf & "R,1,2,1"
-                   Program.btn_Run.PerformClick()
+                   RunScript(Program, "R,1,2,5" & vbLf & "R,1,2,1")
                    Assert.True(UI.WaitFor(Function() Program.ErrorRTB.Text.Contains("Error on line 0. ON/OFF value must be 0 or 1")))
                    UI.WaitFor(Function() False, 500)
                    Assert.Equal("OFF", Program.TextBox7.Text)

@@ -7,7 +7,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Runs once, half a second after the load. With the port open the controller is identified;
-    ''' with no controller the window is enabled and Dialog1 offers Demo Mode or Continue.
+    ''' with no controller the splash closes and Dialog1 offers Demo Mode or Continue.
     ''' </summary>
     Private Sub LoadTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadTimer.Tick
         LoadTimer.Enabled = False
@@ -16,7 +16,6 @@ Partial Public Class Form1
         Else
             InfoProgressBarTimer.Enabled = False
             Intro_Form.Close()
-            Me.Enabled = True
             Dialog1.Show()
         End If
     End Sub

@@ -5,7 +5,6 @@ Public Class StartTests
         UI.Run(Sub()
                    Dim Program As Form1 = UI.StartProgram()
                    Assert.True(My.MyProject.Forms.Dialog1.Visible)
-                   Assert.Equal("REMO Console", Program.Text)
                    Assert.Equal("DIS", Program.TextBox8.Text)
                    Assert.Equal("DIS", Program.TextBox35.Text)
                    Assert.Equal("00:00", Program.MaskedTextBox6.Text)

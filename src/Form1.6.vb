@@ -143,7 +143,7 @@ Partial Public Class Form1
             If timeout = -1 Then timeout = 0
 
             Dim InitBuff(2) As String
-            InitBuff = RxBuff.Split("*")
+            InitBuff = Split(RxBuff, "*")
 
             Dim ConnectionFailed As Boolean = False
             Position = InStr(InitBuff(0), "REMO")

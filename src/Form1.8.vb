@@ -236,15 +236,17 @@ Partial Public Class Form1
                 End If
             End If ' waitingfortime check
         Catch ex As Exception
+            ErrorRTB.AppendText("Error on line " & CurrentLine & ". " & ex.Message & vbNewLine)
+            PrgmEditorStat = False
         End Try
         CharCnt = 0
     End Sub
     ''' <summary>
     ''' Counts down the ticks of one wait. Starting from 3, ticks one and two decrement to 1 and
-    ''' tick three sets TimeUP, so the wait lasts TimerIterations intervals.
+    ''' tick three sets TimeUP, so the wait lasts TimerIterations intervals (one for 0 or less).
     ''' </summary>
     Private Sub SecondTimer_Tick(sender As System.Object, e As System.EventArgs) Handles PrgmEditorTimer.Tick
-        If TimerIterations = 1 Then
+        If TimerIterations <= 1 Then
             TimeUP = True
             PrgmEditorTimer.Enabled = False
 
@@ -397,15 +399,14 @@ Partial Public Class Form1
             Try
                 ListBox4.Items.Clear()
                 Dim Filenames(999) As String
-                ' GetFileSystemEntries returns a new array, and Split below does too, so the
-                ' declared sizes do not limit anything.
+                ' GetFileSystemEntries returns a new array, so its declared size does not limit
+                ' anything.
                 Filenames = Directory.GetFileSystemEntries(ProgramLibaryPath)
                 Dim Simplename(9) As String
                 Dim count As Integer = 0
                 While count < Filenames.Length
-                    ' Keeps the text before the first dot of the file name. A name that itself
-                    ' contains a dot is listed shortened and will not load.
-                    Simplename = Split(Path.GetFileName(Filenames(count)), ".")
+                    ' Drops the extension only, so "name .txt" is listed as "name ", dots and all.
+                    Simplename(0) = Path.GetFileNameWithoutExtension(Filenames(count))
                     ListBox4.Items.Insert(count, Simplename(0))
                     count = count + 1
 

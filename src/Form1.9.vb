@@ -182,7 +182,7 @@ Partial Public Class Form1
         OpenFileDialog1.Filter = "Wav files (*.wav)|*.wav|All files (*.*)|*.*"
 
         OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> "OpenFileDialog1" Then
+        If OpenFileDialog1.FileName <> "" Then
             txt_ONSoundPath.Text = OpenFileDialog1.FileName
 
 
@@ -204,7 +204,7 @@ Partial Public Class Form1
         OpenFileDialog1.Filter = "Wav files (*.wav)|*.wav|All files (*.*)|*.*"
 
         OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> "OpenFileDialog1" Then
+        If OpenFileDialog1.FileName <> "" Then
             txt_OFFSoundPath.Text = OpenFileDialog1.FileName
 
 
@@ -225,7 +225,7 @@ Partial Public Class Form1
         OpenFileDialog1.Filter = "Wav files (*.wav)|*.wav|All files (*.*)|*.*"
 
         OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> "OpenFileDialog1" Then
+        If OpenFileDialog1.FileName <> "" Then
             txt_MusicPath.Text = OpenFileDialog1.FileName
 
 

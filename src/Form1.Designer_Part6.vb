@@ -329,12 +329,13 @@ Partial Class Form1
         Label3.TabIndex = 3
         Label3.Text = "Select the Channel(s) and Receiver Modules to use:"
         CheckBox1.AutoSize = True
-        CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.Remote_Outlet.My.MySettings.Default, "Ch1Stat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        CheckBox1.Checked = Global.Remote_Outlet.My.MySettings.Default.Ch1Stat
+        CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.Remote_Outlet.My.MySettings.Default, "Ch1Stat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         CheckBox1.Location = New System.Drawing.Point(19, 55)
         CheckBox1.Name = "CheckBox1"
         CheckBox1.Size = New System.Drawing.Size(74, 17)
         CheckBox1.TabIndex = 0
-        CheckBox1.Text = Global.Remote_Outlet.My.MySettings.Default.Ch1Stat
+        CheckBox1.Text = "Channel 1"
         CheckBox1.UseVisualStyleBackColor = True
         TabControl1.Controls.Add(Me.TabPage1)
         TabControl1.Controls.Add(Me.TabPage2)

@@ -18,10 +18,10 @@ Public Class ProgramTests
         Using Device As Started = Started.Controller()
             UI.Run(Sub()
                        Dim Program As Form1 = UI.StartProgram("/dev/ttyUSB0")
-                       RunScript(Program, "R,1,2,1" & vbLf & "B,1" & vbLf & "r,1,2,0")
+                       RunScript(Program, "R,1,2,1" & vbLf & "B,1" & vbLf & "s,0" & vbLf & "r,1,2,0")
                        Assert.True(Device.WaitFor("R121: Ch1 R2 ON"))
                        Assert.True(Device.WaitFor("R120: Ch1 R2 OFF"))
-                       Assert.Equal("3", Program.linesLabel.Text)
+                       Assert.Equal("4", Program.linesLabel.Text)
                        Assert.True(UI.WaitFor(Function() Program.TextBox7.Text = "OFF"))
                        Assert.Equal("", Program.ErrorRTB.Text)
                    End Sub)
@@ -45,12 +45,14 @@ Public Class ProgramTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub ABadLineStopsTheRunWithItsError()
+    <Theory>
+    <InlineData("R,1,2,5", "Error on line 0. ON/OFF value must be 0 or 1")>
+    <InlineData("R,1,2", "Error on line 0.")>
+    Public Sub ABadLineStopsTheRunWithItsError(ByVal BadLine As String, ByVal ErrorText As String)
         UI.Run(Sub()
                    Dim Program As Form1 = UI.StartDemo()
-                   RunScript(Program, "R,1,2,5" & vbLf & "R,1,2,1")
-                   Assert.True(UI.WaitFor(Function() Program.ErrorRTB.Text.Contains("Error on line 0. ON/OFF value must be 0 or 1")))
+                   RunScript(Program, BadLine & vbLf & "R,1,2,1")
+                   Assert.True(UI.WaitFor(Function() Program.ErrorRTB.Text.Contains(ErrorText)))
                    UI.WaitFor(Function() False, 500)
                    Assert.Equal("OFF", Program.TextBox7.Text)
                End Sub)
@@ -65,15 +67,15 @@ Public Class ProgramTests
                    Dim Program As Form1 = UI.StartDemo()
                    Program.TabControl1.SelectedTab = Program.TabPage4
                    Program.ProgramEditorRTB.Text = "R,1,2,1" & vbLf & "B,1"
-                   Program.TextBox26.Text = "Lights"
+                   Program.TextBox26.Text = "Porch.Lights"
                    Program.Button38.PerformClick()
-                   Assert.True(File.Exists(Path.Combine(Library, "Remote_Outlet", "Programs Library", "Lights .txt")))
-                   Assert.True(UI.WaitFor(Function() Program.ListBox4.Items.Contains("Lights ")))
+                   Assert.True(File.Exists(Path.Combine(Library, "Remote_Outlet", "Programs Library", "Porch.Lights .txt")))
+                   Assert.True(UI.WaitFor(Function() Program.ListBox4.Items.Contains("Porch.Lights ")))
                    Program.Button45.PerformClick()
                    Program.Button61.PerformClick()
-                   Program.ListBox4.SelectedItem = "Lights "
+                   Program.ListBox4.SelectedItem = "Porch.Lights "
                    Assert.Equal("R,1,2,1" & vbLf & "B,1" & vbLf, Program.ProgramEditorRTB.Text)
-                   Assert.Equal("Lights ", Program.TextBox26.Text)
+                   Assert.Equal("Porch.Lights ", Program.TextBox26.Text)
                    Program.Button60.PerformClick()
                    Assert.True(UI.WaitFor(Function() Program.ListBox4.Items.Count = 0))
                End Sub)

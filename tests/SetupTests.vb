@@ -65,6 +65,8 @@ Public Class SetupTests
     Public Sub TickingChannelAndReceiverChoosesIt()
         UI.Run(Sub()
                    Dim Program As Form1 = UI.StartDemo()
+                   Program.CheckBox1.Checked = True
+                   Assert.True(CBool(My.MySettings.Default.Ch1Stat))
                    Program.CheckBox2.Checked = True
                    Assert.True(Program.CheckBox9.Enabled)
                    Program.CheckBox14.Checked = True

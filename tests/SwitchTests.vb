@@ -95,16 +95,18 @@ Public Class SwitchTests
         UI.Run(Sub()
                    Dim Program As Form1 = UI.StartDemo()
                    Program.TabControl1.SelectedTab = Program.TabPage3
-                   For Each Timer As Integer In {0, 1, 10}
+                   For Each Timer As Integer In {0, 1, 2, 10}
                        Program.SelectTimerComboBox.SelectedIndex = Timer
                        Program.SelectRXComboBox.SelectedIndex = 2
                        Program.Button15.PerformClick()
                    Next
-                   Assert.True(UI.WaitFor(Function() Program.TextBox3.Text = "R3"))
+                   Assert.True(UI.WaitFor(Function() Program.TextBox4.Text = "R3"))
                    Program.Button47.PerformClick()
+                   Program.Button48.PerformClick()
                    Assert.True(Program.RadioButton5.Checked)
                    Assert.True(Program.RadioButton4.Checked)
                    Assert.Equal("Nickname", Program.TextBox3.Text)
+                   Assert.Equal("Nickname", Program.TextBox4.Text)
                    Assert.Equal("R3", Program.TextBox2.Text)
                    Program.Button57.PerformClick()
                    Assert.True(Program.RadioButton21.Checked)
@@ -124,6 +126,14 @@ Public Class SwitchTests
                    Program.txt_ONSoundPath.Text = Started.Wav()
                    Program.txt_OFFSoundPath.Text = Started.Wav()
                    Program.txt_MusicPath.Text = Started.Wav()
+                   ' Cancels each browse dialog that opens: the chosen paths stay.
+                   Dim Cancel As New Windows.Forms.Timer() With {.Interval = 300, .Enabled = True}
+                   AddHandler Cancel.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(Open) Open.Modal).ToList().ForEach(Sub(Open) Open.Close())
+                   Program.btn_BrowseforONSound.PerformClick()
+                   Program.btn_BrowseforOFFSound.PerformClick()
+                   Program.btn_BrowseforMusic.PerformClick()
+                   Cancel.Dispose()
+                   Assert.Equal({Started.Wav(), Started.Wav(), Started.Wav()}, {Program.txt_ONSoundPath.Text, Program.txt_OFFSoundPath.Text, Program.txt_MusicPath.Text})
                    Program.chk_PlayONSound.Checked = True
                    Program.chk_PlayOFFSound.Checked = True
                    Program.Button64.PerformClick()

@@ -202,10 +202,10 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Channel 1")>  _
-        Public Property Ch1Stat() As String
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property Ch1Stat() As Boolean
             Get
-                Return CType(Me("Ch1Stat"),String)
+                Return CType(Me("Ch1Stat"),Boolean)
             End Get
             Set
                 Me("Ch1Stat") = value

@@ -65,10 +65,10 @@ Partial Public Class Form1
     Private AlarmTimeElapsed As New Stopwatch
     Private Music As New System.Media.SoundPlayer
     ''' <summary>
-    ''' A Thread can be started only once, so a second Start on T2 throws ThreadStateException;
-    ''' playing again needs a new Thread.
+    ''' A Thread can be started only once, so a second Start on MusicThread throws
+    ''' ThreadStateException; playing again needs a new Thread.
     ''' </summary>
-    Private T2 As New Thread(AddressOf MusicGo)
+    Private MusicThread As New Thread(AddressOf MusicGo)
 
     Public Sub New()
         InitializeComponent()

@@ -245,7 +245,7 @@ Partial Public Class Form1
     ''' Counts down the ticks of one wait. Starting from 3, ticks one and two decrement to 1 and
     ''' tick three sets TimeUP, so the wait lasts TimerIterations intervals (one for 0 or less).
     ''' </summary>
-    Private Sub SecondTimer_Tick(sender As System.Object, e As System.EventArgs) Handles PrgmEditorTimer.Tick
+    Private Sub PrgmEditorTimer_Tick(sender As System.Object, e As System.EventArgs) Handles PrgmEditorTimer.Tick
         If TimerIterations <= 1 Then
             TimeUP = True
             PrgmEditorTimer.Enabled = False
@@ -648,14 +648,14 @@ Partial Public Class Form1
         Try
             ' A thread can be started only once. A stopped thread cannot be restarted, so a new
             ' one is created for it.
-            If T2.ThreadState = ThreadState.Unstarted Then
-                T2.Start()
-            ElseIf T2.ThreadState = ThreadState.Stopped Then
+            If MusicThread.ThreadState = ThreadState.Unstarted Then
+                MusicThread.Start()
+            ElseIf MusicThread.ThreadState = ThreadState.Stopped Then
 
-                T2 = New Thread(New ThreadStart(AddressOf MusicGo))
-                T2.Start()
+                MusicThread = New Thread(AddressOf MusicGo)
+                MusicThread.Start()
 
-            ElseIf T2.ThreadState = ThreadState.Suspended Then
+            ElseIf MusicThread.ThreadState = ThreadState.Suspended Then
 
             End If
 

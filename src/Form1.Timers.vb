@@ -381,36 +381,36 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ToggleRXModule(ByVal RXnum As Integer) 'this is for timers
         Dim ChanNum As Integer
-        Dim NumNum As Integer
+        Dim ReceiverNum As Integer
 
 
         ' The number within the channel repeats 1, 2, 3 and equals RXnum Mod 3 + 1. For example,
-        ' RXnum 7 gives number 2. Outside 0 to 11 no case matches and NumNum stays 0.
+        ' RXnum 7 gives number 2. Outside 0 to 11 no case matches and ReceiverNum stays 0.
         Select Case RXnum
             Case Is = 0
-                NumNum = 1
+                ReceiverNum = 1
             Case Is = 1
-                NumNum = 2
+                ReceiverNum = 2
             Case Is = 2
-                NumNum = 3
+                ReceiverNum = 3
             Case Is = 3
-                NumNum = 1
+                ReceiverNum = 1
             Case Is = 4
-                NumNum = 2
+                ReceiverNum = 2
             Case Is = 5
-                NumNum = 3
+                ReceiverNum = 3
             Case Is = 6
-                NumNum = 1
+                ReceiverNum = 1
             Case Is = 7
-                NumNum = 2
+                ReceiverNum = 2
             Case Is = 8
-                NumNum = 3
+                ReceiverNum = 3
             Case Is = 9
-                NumNum = 1
+                ReceiverNum = 1
             Case Is = 10
-                NumNum = 2
+                ReceiverNum = 2
             Case Is = 11
-                NumNum = 3
+                ReceiverNum = 3
 
         End Select
 
@@ -465,7 +465,7 @@ Partial Public Class Form1
                     End If
                     ' The channel and number from the first two Select blocks reach UpdateRX here.
                     ' Their two tables and this Select must keep the same RXnum cases.
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 1
                 If C1R2Stat = TriState.UseDefault Then
@@ -477,7 +477,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 2
                 If C1R3Stat = TriState.UseDefault Then
@@ -489,7 +489,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 3
                 If C2R1Stat = TriState.UseDefault Then
@@ -501,7 +501,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
 
             Case Is = 4
@@ -514,7 +514,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 5
                 If C2R3Stat = TriState.UseDefault Then
@@ -526,7 +526,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 6
                 If C3R1Stat = TriState.UseDefault Then
@@ -538,7 +538,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 7
                 If C3R2Stat = TriState.UseDefault Then
@@ -550,7 +550,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 8
                 If C3R3Stat = TriState.UseDefault Then
@@ -562,7 +562,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 9
                 If C4R1Stat = TriState.UseDefault Then
@@ -574,7 +574,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 10
                 If C4R2Stat = TriState.UseDefault Then
@@ -586,7 +586,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
             Case Is = 11
                 If C4R3Stat = TriState.UseDefault Then
@@ -598,7 +598,7 @@ Partial Public Class Form1
                     ElseIf C1R1Stat = TriState.True Then
                         ONoff = False
                     End If
-                    UpdateRX(ChanNum, NumNum, ONoff)
+                    UpdateRX(ChanNum, ReceiverNum, ONoff)
                 End If
         End Select
 

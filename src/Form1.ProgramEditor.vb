@@ -31,8 +31,7 @@ Partial Public Class Form1
                 Dim linecount As Integer = ProgramEditorRTB.Lines.Length
                 linesLabel.Text = linecount
                 ProgressBar1.Maximum = linecount
-                ' Split replaces this array, so its size sets no limit on the number of fields.
-                Dim ParaLine(30) As String
+                Dim ParaLine() As String
                 While (CurrentLine < linecount)
                     ' Counts the lines after the current one. For example, with 10 lines and
                     ' CurrentLine 3 this shows 6.
@@ -41,7 +40,7 @@ Partial Public Class Form1
                     Dim words As String = ProgramEditorRTB.Lines(CurrentLine)
                     ' Lines are split on commas only. Spaces stay inside the fields, so "R, 1,2,1"
                     ' fails the channel check.
-                    ParaLine = words.Split(CType(",", Char))
+                    ParaLine = words.Split(","c)
 
                     ' Each command letter is accepted in upper or lower case, and both cases
                     ' behave the same.
@@ -310,11 +309,9 @@ Partial Public Class Form1
         TextBox26.Text = fn
 
         Dim path As String
-        Dim path1 As String
         ' Files are saved as "name .txt", with a space before the extension. The library path is
         ' concatenated directly, so it has to end with a separator.
         path = ProgramLibaryPath & fn & " .txt"
-        path1 = path.Trim
         If Not System.IO.File.Exists(path) Then
             'File does not currently exist
 
@@ -398,16 +395,11 @@ Partial Public Class Form1
         If Directory.Exists(ProgramLibaryPath) Then
             Try
                 ListBox4.Items.Clear()
-                Dim Filenames(999) As String
-                ' GetFileSystemEntries returns a new array, so its declared size does not limit
-                ' anything.
-                Filenames = Directory.GetFileSystemEntries(ProgramLibaryPath)
-                Dim Simplename(9) As String
+                Dim Filenames() As String = Directory.GetFileSystemEntries(ProgramLibaryPath)
                 Dim count As Integer = 0
                 While count < Filenames.Length
                     ' Drops the extension only, so "name .txt" is listed as "name ", dots and all.
-                    Simplename(0) = Path.GetFileNameWithoutExtension(Filenames(count))
-                    ListBox4.Items.Insert(count, Simplename(0))
+                    ListBox4.Items.Insert(count, Path.GetFileNameWithoutExtension(Filenames(count)))
                     count = count + 1
 
                 End While

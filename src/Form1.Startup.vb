@@ -18,13 +18,9 @@ Partial Public Class Form1
         'Verify Network info
         Try
             Dim strHostName As String
-            Dim objList As System.Collections.Specialized.StringCollection
             Dim ipHostEntry As System.Net.IPHostEntry
-            Dim i As Integer
             Dim ip As System.Net.IPAddress
             Dim ips() As System.Net.IPAddress
-
-            objList = New System.Collections.Specialized.StringCollection
 
             strHostName = System.Net.Dns.GetHostName
 
@@ -33,16 +29,14 @@ Partial Public Class Form1
 
             Label124.Text = strHostName
             ips = ipHostEntry.AddressList
-            i = 0
             For Each ip In ips
-                If ips(i).ToString.Length <= 17 Then
-                    Label125.Text = ips(i).ToString
+                If ip.ToString.Length <= 17 Then
+                    Label125.Text = ip.ToString
                     Exit For
                 End If
                 ' This stays on the label only if no address qualifies. If AddressList is empty,
                 ' the label is not changed here.
                 Label125.Text = "Unknown IP"
-                i += 1
             Next
         Catch ex As Exception
             Label125.Text = "Unknown IP"
@@ -142,8 +136,7 @@ Partial Public Class Form1
             ' after this step sees it.
             If timeout = -1 Then timeout = 0
 
-            Dim InitBuff(2) As String
-            InitBuff = Split(RxBuff, "*")
+            Dim InitBuff() As String = Split(RxBuff, "*")
 
             Dim ConnectionFailed As Boolean = False
             Position = InStr(InitBuff(0), "REMO")

@@ -31,18 +31,11 @@ Partial Public Class Form1
     Dim Timer12ONTime As String = "0000"
     Dim Timer12OFFTime As String = "0000"
 
-    ''' <summary>
-    ''' VB array sizes are upper indexes, so Ports holds 51 entries (0 to 50) and the 99-sized
-    ''' arrays below hold 100 each.
-    ''' </summary>
     Dim Ports(50) As String
     Dim NewPorts(99) As String
     Dim CurrentPorts(99) As String
     Dim StatusReport(99) As String
     Dim Commands(99) As String
-    ''' <summary>
-    ''' Indexes 0 to 11 give twelve names.
-    ''' </summary>
     Dim RXNames(11) As String
     Dim NewNames As Boolean = True
     'Status flags
@@ -64,10 +57,6 @@ Partial Public Class Form1
     Private Elapsedtime As New Stopwatch
     Private AlarmTimeElapsed As New Stopwatch
     Private Music As New System.Media.SoundPlayer
-    ''' <summary>
-    ''' A Thread can be started only once, so a second Start on MusicThread throws
-    ''' ThreadStateException; playing again needs a new Thread.
-    ''' </summary>
     Private MusicThread As New Thread(AddressOf MusicGo)
 
     Public Sub New()
@@ -76,10 +65,7 @@ Partial Public Class Form1
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Finally makes the base form dispose even if disposing components throws.
         Try
-            ' Components are released only on an explicit Dispose, not from the finalizer, and
-            ' components may be Nothing.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

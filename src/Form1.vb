@@ -9,16 +9,8 @@ Imports System.Media
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Disposing an IContainer disposes every component added to it.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets handlers attach through Handles clauses. Assigning a new object to one of
-    ''' these fields moves those handlers from the old object to the new one, and assigning Nothing
-    ''' detaches them.
-    ''' </summary>
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -73,26 +65,11 @@ Partial Public Class Form1
     Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
     Friend WithEvents Panel12 As System.Windows.Forms.Panel
     Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' Every Windows Forms Timer here raises Tick on the UI thread. A Tick handler that sleeps or
-    ''' waits on the serial port stalls the whole form and delays every other timer until it
-    ''' returns. A timer that falls behind does not queue extra ticks.
-    ''' </summary>
     Friend WithEvents MainTick As System.Windows.Forms.Timer
-    ''' <summary>
-    ''' SerialPort raises DataReceived on a thread-pool thread, not the UI thread. A handler that
-    ''' updates labels, text boxes or other controls must marshal through Invoke or BeginInvoke.
-    ''' ReadTimeout defaults to SerialPort.InfiniteTimeout, so a blocking read with no reply waits
-    ''' indefinitely unless a finite timeout is set.
-    ''' </summary>
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents LoadTimer As System.Windows.Forms.Timer
     Friend WithEvents TimerTimer As System.Windows.Forms.Timer
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    ''' <summary>
-    ''' A NotifyIcon left visible and undisposed when the process ends can stay in the notification
-    ''' area until the pointer passes over it.
-    ''' </summary>
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -257,9 +234,6 @@ Partial Public Class Form1
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Label26 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' SelectedIndex is -1 when nothing is selected or the list is empty.
-    ''' </summary>
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents CurrentPortTextbox As System.Windows.Forms.TextBox
     Friend WithEvents Label27 As System.Windows.Forms.Label
@@ -329,28 +303,12 @@ Partial Public Class Form1
     Friend WithEvents btn_BrowseforMusic As System.Windows.Forms.Button
     Friend WithEvents btn_BrowseforOFFSound As System.Windows.Forms.Button
     Friend WithEvents btn_BrowseforONSound As System.Windows.Forms.Button
-    ''' <summary>
-    ''' A single dialog instance keeps its Filter, InitialDirectory and FileName between ShowDialog
-    ''' calls. Each caller must set whatever it relies on before showing it.
-    ''' </summary>
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-    ''' <summary>
-    ''' CheckedChanged fires both when the user clicks and when code sets Checked.
-    ''' </summary>
     Friend WithEvents chk_PlayOFFSound As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' CheckedChanged fires both when the user clicks and when code sets Checked.
-    ''' </summary>
     Friend WithEvents chk_PlayONSound As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' CheckedChanged fires both when the user clicks and when code sets Checked.
-    ''' </summary>
     Friend WithEvents chk_DisableONOFFSounds As System.Windows.Forms.CheckBox
 
     Private selected As String
-    ''' <summary>
-    ''' Dim at class level declares a Private field. Both strings are Nothing until assigned.
-    ''' </summary>
     Dim now1 As String
     Dim now2 As String
     Private DoorStat As String
@@ -371,7 +329,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' One saved name per outlet, twelve in all: four channels with relays 1 to 3 each, matching
-    ''' the Ch1R1Name to CH4R3Name text boxes above. They are Nothing until assigned.
+    ''' the Ch1R1Name to CH4R3Name text boxes above.
     ''' </summary>
     Private Ch1R1SavedName As String
     Private Ch1R2SavedName As String
@@ -391,27 +349,14 @@ Partial Public Class Form1
 
     Private ProgramLibaryPath As String
 
-    ''' <summary>
-    ''' Starts False.
-    ''' </summary>
     Private NewData As Boolean
 
-    ''' <summary>
-    ''' Every Boolean flag in this block, including the per-schedule enables, starts False when the
-    ''' form is created.
-    ''' </summary>
     Private Portconnected As Boolean
     Private CmdFlag As Boolean
     Private TimeoutEnable As Boolean
     Private WaitngForUpdate As Boolean
     Private CancelFlag As Boolean
-    ''' <summary>
-    ''' Starts False.
-    ''' </summary>
     Private CmdTimeOut As Boolean
-    ''' <summary>
-    ''' Starts False.
-    ''' </summary>
     Private ComTimeOut As Boolean
     Private SelAction As Boolean
     Private Timer1Enabled As Boolean
@@ -427,7 +372,7 @@ Partial Public Class Form1
     Private Timer11Enabled As Boolean
     Private Timer12Enabled As Boolean
     ''' <summary>
-    ''' Per-schedule ON and OFF flags, one pair for each of schedules 1 to 12. All start False.
+    ''' Per-schedule ON and OFF flags, one pair for each of schedules 1 to 12.
     ''' </summary>
     Private T1SetON As Boolean
     Private T1SetOFF As Boolean
@@ -453,55 +398,30 @@ Partial Public Class Form1
     Private T11SetOFF As Boolean
     Private T12SetON As Boolean
     Private T12SetOFF As Boolean
-    ''' <summary>
-    ''' The sound and music flags start False like the rest.
-    ''' </summary>
     Private Musicwastopped As Boolean
     Private TimeUP As Boolean
     Private WaitingforTimeUP As Boolean
-    ''' <summary>
-    ''' Starts False.
-    ''' </summary>
     Private FailToConnect As Boolean
     Private MusicPlaying As Boolean
-    ''' <summary>
-    ''' Starts False.
-    ''' </summary>
     Private DisableONOFFSounds As Boolean
-    ''' <summary>
-    ''' Starts False until explicitly set.
-    ''' </summary>
     Private ProgrammedStoppedSuccessfully As Boolean
 
 
-    ''' <summary>
-    ''' Like the relay states, this starts at the TriState zero value until it is assigned.
-    ''' </summary>
     Private PrgmEditorStat As TriState
 
-    ''' <summary>
-    ''' VB Integer is 32-bit signed with a maximum of 2,147,483,647. With overflow checking on,
-    ''' which is the VB default, incrementing past that throws OverflowException. A counter bumped
-    ''' once per millisecond would reach it after about 24.8 days.
-    ''' </summary>
     Private DataCnt As Integer
     Private Highest As Integer
     Private TempVol As Integer
     Private VoiceSelect As Integer
     Private Position As Integer
     Private VoiceSpeed As Integer
-    ''' <summary>
-    ''' Integer timeouts and counters start at 0, so any countdown must be loaded before its first
-    ''' check.
-    ''' </summary>
     Private timeout As Integer
     Private DataTimeout As Integer
 
     Private SelChannel As Integer
     Private SelModNum As Integer
     ''' <summary>
-    ''' Per-schedule integers for schedules 1 to 12. Each starts at 0 until a value is assigned, so
-    ''' 0 is what a schedule holds before it is configured.
+    ''' Per-schedule integers for schedules 1 to 12.
     ''' </summary>
     Private Timer1RX As Integer
     Private Timer2RX As Integer
@@ -521,9 +441,6 @@ Partial Public Class Form1
     Private DeviceID As Integer
     Private CharCnt As Integer
 
-    ''' <summary>
-    ''' TimeSpan is a structure, so this starts as TimeSpan.Zero rather than Nothing.
-    ''' </summary>
     Private AlarmTime As TimeSpan
 
 End Class
